@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Microsoft.Win32
-
 ''' <summary>
 ''' The Startup Manager's jobs, reached as the program reaches them: Form2, Options, then the
 ''' Startup Manager's default instance. Each test writes its own uniquely named Run values.
@@ -44,9 +41,6 @@ Public Class StartupManagerTests
         Try
             Dim manager = OpenManager()
             Assert.Equal(AllNames(keys), Listed(manager))
-            Dim shown = Listed(manager)
-            Assert.True(Array.IndexOf(shown, name & "User") < Array.IndexOf(shown, name & "Machine"))
-            Assert.True(Array.IndexOf(shown, name & "Machine") < Array.IndexOf(shown, name & "Wow"))
         Finally
             keys(0).DeleteValue(name & "User", False)
             keys(1).DeleteValue(name & "Machine", False)
