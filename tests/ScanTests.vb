@@ -5,12 +5,17 @@ Public Class ScanTests
 
     Private Shared ReadOnly Forms As Global.Symeria.My.MyProject.MyForms = Global.Symeria.My.MyProject.Forms
 
-    <Fact>
-    Public Sub ScanOpensTheNoticeFadedInAtTheLowerRightCorner()
+    Private Shared Function StartScan() As Global.Symeria.Form2
         Dim main = Forms.Form2
         main.Show()
         main.TabControl1.SelectedIndex = 0
         main.Button1.PerformClick()
+        Return main
+    End Function
+
+    <Fact>
+    Public Sub ScanOpensTheNoticeFadedInAtTheLowerRightCorner()
+        Dim main = StartScan()
         Assert.Equal("Scanning", main.Scanner.Text)
         Assert.Equal("Scanning", main.Status.Text)
         Assert.Equal(Color.Green, main.Status.ForeColor)
@@ -19,11 +24,7 @@ Public Class ScanTests
         Dim notice = Forms.Form7
         Dim placed As Point
         AddHandler notice.Load, Sub() placed = notice.Location
-        Dim deadline = Date.Now.AddSeconds(10)
-        While Not notice.Visible AndAlso Date.Now < deadline
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
+        PumpUntil(Function() notice.Visible)
         Assert.True(notice.Visible)
         Assert.True(notice.TopMost)
         Assert.Equal(1.0, notice.Opacity)
@@ -35,10 +36,7 @@ Public Class ScanTests
 
     <Fact>
     Public Sub ViewResultsIdlesTheMainWindowOnItsResultsTab()
-        Dim main = Forms.Form2
-        main.Show()
-        main.TabControl1.SelectedIndex = 0
-        main.Button1.PerformClick()
+        Dim main = StartScan()
         main.Hide()
         Dim notice = Forms.Form7
         notice.Show()
@@ -55,10 +53,7 @@ Public Class ScanTests
 
     <Fact>
     Public Sub IgnoreIdlesTheMainWindowAndKeepsItsTab()
-        Dim main = Forms.Form2
-        main.Show()
-        main.TabControl1.SelectedIndex = 0
-        main.Button1.PerformClick()
+        Dim main = StartScan()
         Dim notice = Forms.Form7
         notice.Show()
         notice.Button5.PerformClick()

@@ -90,11 +90,7 @@ Public Class StartupManagerTests
     Public Sub MinimizeMinimizesTheManager()
         Dim manager = OpenManager()
         manager.Button9.PerformClick()
-        Dim deadline = Date.Now.AddSeconds(5)
-        While manager.WindowState <> FormWindowState.Minimized AndAlso Date.Now < deadline
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
+        PumpUntil(Function() manager.WindowState = FormWindowState.Minimized)
         Assert.Equal(FormWindowState.Minimized, manager.WindowState)
     End Sub
 
