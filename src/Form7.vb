@@ -9,8 +9,8 @@ Public Class Form7
         Me.TopMost = True
         ' Setting Top and Left in Load overrides the designer's CenterScreen start and pins the
         ' notice to the primary screen's working-area lower-right corner.
-        Me.Top = Screen.PrimaryScreen.WorkingArea.Height - Me.Height
-        Me.Left = Screen.PrimaryScreen.WorkingArea.Width - Me.Width
+        Me.Top = Screen.PrimaryScreen.WorkingArea.Bottom - Me.Height
+        Me.Left = Screen.PrimaryScreen.WorkingArea.Right - Me.Width
         Fade_Effect.FadeIn()
     End Sub
 

@@ -19,17 +19,19 @@ Public Class StartupManager
                 Me.ListBox1.Items.Add(oReg.GetValueNames()(index))
 
             Next
+            oReg.Close()
         Catch ex As Exception
         End Try
 
 
 
-        key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+        key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
         Try
             key.GetValueNames()
             For I As Integer = 0 To UBound(key.GetValueNames())
                 ListBox1.Items.Add(key.GetValueNames()(I))
             Next
+            key.Close()
         Catch ex As Exception
         End Try
 
@@ -38,12 +40,13 @@ Public Class StartupManager
 
         ' On 64-bit Windows this key holds the 32-bit entries. Where it is absent, the list is
         ' left unchanged.
-        key2 = Registry.LocalMachine.OpenSubKey("Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run", True)
+        key2 = Registry.LocalMachine.OpenSubKey("Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run")
         Try
             key2.GetValueNames()
             For I As Integer = 0 To UBound(key2.GetValueNames())
                 ListBox1.Items.Add(key2.GetValueNames()(I))
             Next
+            key2.Close()
         Catch ex As Exception
         End Try
     End Sub
@@ -54,8 +57,18 @@ Public Class StartupManager
         ' selection, every DeleteValue fails inside its Try.
         Dim stuff As String = ListBox1.SelectedItem
         key = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
-        key2 = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
-        key86 = Registry.LocalMachine.OpenSubKey("Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run", True)
+        ' Without administrator rights the machine keys open only for reading, so their deletes
+        ' fail inside their Try blocks while the user's own key is still cleaned and all are listed.
+        Try
+            key2 = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+        Catch ex As Exception
+            key2 = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
+        End Try
+        Try
+            key86 = Registry.LocalMachine.OpenSubKey("Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run", True)
+        Catch ex As Exception
+            key86 = Registry.LocalMachine.OpenSubKey("Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run")
+        End Try
 
 
         ' Each delete has its own Try so that a key without the value does not stop the others.
@@ -82,6 +95,7 @@ Public Class StartupManager
             For I As Integer = 0 To UBound(key.GetValueNames())
                 ListBox1.Items.Add(key.GetValueNames()(I))
             Next
+            key.Close()
         Catch ex As Exception
         End Try
 
@@ -90,6 +104,7 @@ Public Class StartupManager
             For I As Integer = 0 To UBound(key2.GetValueNames())
                 ListBox1.Items.Add(key2.GetValueNames()(I))
             Next
+            key2.Close()
         Catch ex As Exception
         End Try
 
@@ -98,6 +113,7 @@ Public Class StartupManager
             For I As Integer = 0 To UBound(key86.GetValueNames())
                 ListBox1.Items.Add(key86.GetValueNames()(I))
             Next
+            key86.Close()
         Catch ex As Exception
         End Try
     End Sub

@@ -29,7 +29,7 @@ Public Class ScanTests
         Assert.True(notice.TopMost)
         Assert.Equal(1.0, notice.Opacity)
         Dim area = Screen.PrimaryScreen.WorkingArea
-        Assert.Equal(New Point(area.Width - notice.Width, area.Height - notice.Height), placed)
+        Assert.Equal(New Point(area.Right - notice.Width, area.Bottom - notice.Height), placed)
         main.Time.Stop()
         notice.Close()
     End Sub

@@ -1,6 +1,8 @@
 ''' <summary>
 ''' The Startup Manager's jobs, reached as the program reaches them: Form2, Options, then the
-''' Startup Manager's default instance. Each test writes its own uniquely named Run values.
+''' Startup Manager's default instance. Each test writes its own uniquely named Run values. Under
+''' Mono, closing a key ends the other open handles to it, so the keys are opened again after the
+''' manager acts and the expected names are read before it.
 ''' </summary>
 Public Class StartupManagerTests
 
@@ -38,10 +40,12 @@ Public Class StartupManagerTests
         keys(0).SetValue(name & "User", "user.exe")
         keys(1).SetValue(name & "Machine", "machine.exe")
         keys(2).SetValue(name & "Wow", "wow.exe")
+        Dim expected = AllNames(keys)
         Try
             Dim manager = OpenManager()
-            Assert.Equal(AllNames(keys), Listed(manager))
+            Assert.Equal(expected, Listed(manager))
         Finally
+            keys = RunKeys()
             keys(0).DeleteValue(name & "User", False)
             keys(1).DeleteValue(name & "Machine", False)
             keys(2).DeleteValue(name & "Wow", False)
@@ -60,14 +64,18 @@ Public Class StartupManagerTests
             Dim manager = OpenManager()
             manager.ListBox1.SelectedIndex = -1
             manager.KryptonButton1.PerformClick()
+            keys = RunKeys()
             Assert.All(keys, Sub(k) Assert.Contains(name, k.GetValueNames()))
+            Dim expected = AllNames(keys).Where(Function(n) n <> name).ToArray()
 
             manager.ListBox1.SelectedItem = name
             manager.KryptonButton1.PerformClick()
+            keys = RunKeys()
             Assert.All(keys, Sub(k) Assert.DoesNotContain(name, k.GetValueNames()))
             Assert.Contains(name & "Kept", keys(1).GetValueNames())
-            Assert.Equal(AllNames(keys), Listed(manager))
+            Assert.Equal(expected, Listed(manager))
         Finally
+            keys = RunKeys()
             For Each key In keys
                 key.DeleteValue(name, False)
             Next
