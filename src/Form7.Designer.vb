@@ -26,7 +26,7 @@ Partial Class Form7
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
         Me.MenuStrip2 = New System.Windows.Forms.MenuStrip()
         Me.Label14 = New System.Windows.Forms.Label()
-        Me.rscb = New System.Windows.Forms.Button()
+        Me.ViewResultsButton = New System.Windows.Forms.Button()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.detected = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -66,21 +66,21 @@ Partial Class Form7
         Me.Label14.TabIndex = 36
         Me.Label14.Text = "Scan Completed"
         '
-        'rscb
+        'ViewResultsButton
         '
-        Me.rscb.BackColor = System.Drawing.SystemColors.Highlight
-        Me.rscb.FlatAppearance.BorderSize = 0
-        Me.rscb.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.rscb.Font = New System.Drawing.Font("Trebuchet MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.rscb.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.rscb.Image = My.Resources.Resources.x40_53579edit
-        Me.rscb.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.rscb.Location = New System.Drawing.Point(38, 82)
-        Me.rscb.Name = "rscb"
-        Me.rscb.Size = New System.Drawing.Size(229, 49)
-        Me.rscb.TabIndex = 47
-        Me.rscb.Text = "View Results"
-        Me.rscb.UseVisualStyleBackColor = False
+        Me.ViewResultsButton.BackColor = System.Drawing.SystemColors.Highlight
+        Me.ViewResultsButton.FlatAppearance.BorderSize = 0
+        Me.ViewResultsButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ViewResultsButton.Font = New System.Drawing.Font("Trebuchet MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ViewResultsButton.ForeColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.ViewResultsButton.Image = My.Resources.Resources.x40_53579edit
+        Me.ViewResultsButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ViewResultsButton.Location = New System.Drawing.Point(38, 82)
+        Me.ViewResultsButton.Name = "ViewResultsButton"
+        Me.ViewResultsButton.Size = New System.Drawing.Size(229, 49)
+        Me.ViewResultsButton.TabIndex = 47
+        Me.ViewResultsButton.Text = "View Results"
+        Me.ViewResultsButton.UseVisualStyleBackColor = False
         '
         'Button5
         '
@@ -139,7 +139,7 @@ Partial Class Form7
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.detected)
-        Me.Controls.Add(Me.rscb)
+        Me.Controls.Add(Me.ViewResultsButton)
         Me.Controls.Add(Me.Button5)
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.PictureBox3)
@@ -157,7 +157,7 @@ Partial Class Form7
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents MenuStrip2 As System.Windows.Forms.MenuStrip
     Friend WithEvents Label14 As System.Windows.Forms.Label
-    Friend WithEvents rscb As System.Windows.Forms.Button
+    Friend WithEvents ViewResultsButton As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents detected As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label

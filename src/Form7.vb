@@ -18,7 +18,7 @@ Public Class Form7
 
     End Sub
 
-    Private Sub rscb_Click(sender As System.Object, e As System.EventArgs) Handles rscb.Click
+    Private Sub ViewResultsButton_Click(sender As System.Object, e As System.EventArgs) Handles ViewResultsButton.Click
         Form2.Scanner.Text = "Scanner Idling"
         Form2.Status.Text = "Idle"
         Form2.Status.ForeColor = Color.Red

@@ -40,7 +40,7 @@ Public Class ScanTests
         main.Hide()
         Dim notice = Forms.Form7
         notice.Show()
-        notice.rscb.PerformClick()
+        notice.ViewResultsButton.PerformClick()
         Assert.Equal("Scanner Idling", main.Scanner.Text)
         Assert.Equal("Idle", main.Status.Text)
         Assert.Equal(Color.Red, main.Status.ForeColor)
