@@ -24,7 +24,7 @@ Partial Class StartupManager
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(StartupManager))
         Me.ListBox1 = New System.Windows.Forms.ListBox()
-        Me.KryptonButton1 = New System.Windows.Forms.Button()
+        Me.RemoveStartupButton = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label29 = New System.Windows.Forms.Label()
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
@@ -43,21 +43,21 @@ Partial Class StartupManager
         Me.ListBox1.Size = New System.Drawing.Size(456, 173)
         Me.ListBox1.TabIndex = 0
         '
-        'KryptonButton1
+        'RemoveStartupButton
         '
-        Me.KryptonButton1.AccessibleName = ""
-        Me.KryptonButton1.BackColor = System.Drawing.SystemColors.Highlight
-        Me.KryptonButton1.FlatAppearance.BorderColor = System.Drawing.SystemColors.Highlight
-        Me.KryptonButton1.FlatAppearance.BorderSize = 0
-        Me.KryptonButton1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.KryptonButton1.Font = New System.Drawing.Font("Trebuchet MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.KryptonButton1.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.KryptonButton1.Location = New System.Drawing.Point(370, 273)
-        Me.KryptonButton1.Name = "KryptonButton1"
-        Me.KryptonButton1.Size = New System.Drawing.Size(98, 35)
-        Me.KryptonButton1.TabIndex = 29
-        Me.KryptonButton1.Text = "Remove Startup"
-        Me.KryptonButton1.UseVisualStyleBackColor = False
+        Me.RemoveStartupButton.AccessibleName = ""
+        Me.RemoveStartupButton.BackColor = System.Drawing.SystemColors.Highlight
+        Me.RemoveStartupButton.FlatAppearance.BorderColor = System.Drawing.SystemColors.Highlight
+        Me.RemoveStartupButton.FlatAppearance.BorderSize = 0
+        Me.RemoveStartupButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.RemoveStartupButton.Font = New System.Drawing.Font("Trebuchet MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RemoveStartupButton.ForeColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.RemoveStartupButton.Location = New System.Drawing.Point(370, 273)
+        Me.RemoveStartupButton.Name = "RemoveStartupButton"
+        Me.RemoveStartupButton.Size = New System.Drawing.Size(98, 35)
+        Me.RemoveStartupButton.TabIndex = 29
+        Me.RemoveStartupButton.Text = "Remove Startup"
+        Me.RemoveStartupButton.UseVisualStyleBackColor = False
         '
         'Label1
         '
@@ -159,7 +159,7 @@ Partial Class StartupManager
         Me.Controls.Add(Me.Button9)
         Me.Controls.Add(Me.MenuStrip2)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.KryptonButton1)
+        Me.Controls.Add(Me.RemoveStartupButton)
         Me.Controls.Add(Me.ListBox1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -171,7 +171,7 @@ Partial Class StartupManager
 
     End Sub
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
-    Friend WithEvents KryptonButton1 As System.Windows.Forms.Button
+    Friend WithEvents RemoveStartupButton As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label29 As System.Windows.Forms.Label
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox

@@ -5,115 +5,115 @@ Imports Microsoft.Win32
 ''' </summary>
 Public Class StartupManager
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim key As RegistryKey
-        Dim oReg As Microsoft.Win32.RegistryKey
+    Private Sub StartupManager_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim machineKey As RegistryKey
+        Dim userKey As Microsoft.Win32.RegistryKey
 
-        oReg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+        userKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         Try
-            oReg.GetValueNames()
-            ' An empty key gives a UBound of -1, so the loop is skipped. A missing key leaves oReg
+            userKey.GetValueNames()
+            ' An empty key gives a UBound of -1, so the loop is skipped. A missing key leaves userKey
             ' as Nothing, and the Try swallows the exception.
-            For index As Integer = 0 To UBound(oReg.GetValueNames())
+            For index As Integer = 0 To UBound(userKey.GetValueNames())
 
-                Me.ListBox1.Items.Add(oReg.GetValueNames()(index))
+                Me.ListBox1.Items.Add(userKey.GetValueNames()(index))
 
             Next
-            oReg.Close()
+            userKey.Close()
         Catch ex As Exception
         End Try
 
 
 
-        key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
+        machineKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
         Try
-            key.GetValueNames()
-            For I As Integer = 0 To UBound(key.GetValueNames())
-                ListBox1.Items.Add(key.GetValueNames()(I))
+            machineKey.GetValueNames()
+            For I As Integer = 0 To UBound(machineKey.GetValueNames())
+                ListBox1.Items.Add(machineKey.GetValueNames()(I))
             Next
-            key.Close()
+            machineKey.Close()
         Catch ex As Exception
         End Try
 
-        Dim key2 As RegistryKey
+        Dim machine32Key As RegistryKey
 
 
         ' On 64-bit Windows this key holds the 32-bit entries. Where it is absent, the list is
         ' left unchanged.
-        key2 = Registry.LocalMachine.OpenSubKey("Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run")
+        machine32Key = Registry.LocalMachine.OpenSubKey("Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run")
         Try
-            key2.GetValueNames()
-            For I As Integer = 0 To UBound(key2.GetValueNames())
-                ListBox1.Items.Add(key2.GetValueNames()(I))
+            machine32Key.GetValueNames()
+            For I As Integer = 0 To UBound(machine32Key.GetValueNames())
+                ListBox1.Items.Add(machine32Key.GetValueNames()(I))
             Next
-            key2.Close()
+            machine32Key.Close()
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
-        Dim key, key2, key86 As RegistryKey
+    Private Sub RemoveStartupButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveStartupButton.Click
+        Dim userKey, machineKey, machine32Key As RegistryKey
         ' Only names are listed, so a name found in several keys is deleted from each. With no
         ' selection, every DeleteValue fails inside its Try.
-        Dim stuff As String = ListBox1.SelectedItem
-        key = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+        Dim selectedName As String = ListBox1.SelectedItem
+        userKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         ' Without administrator rights the machine keys open only for reading, so their deletes
         ' fail inside their Try blocks while the user's own key is still cleaned and all are listed.
         Try
-            key2 = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+            machineKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         Catch ex As Exception
-            key2 = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
+            machineKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
         End Try
         Try
-            key86 = Registry.LocalMachine.OpenSubKey("Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run", True)
+            machine32Key = Registry.LocalMachine.OpenSubKey("Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run", True)
         Catch ex As Exception
-            key86 = Registry.LocalMachine.OpenSubKey("Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run")
+            machine32Key = Registry.LocalMachine.OpenSubKey("Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run")
         End Try
 
 
         ' Each delete has its own Try so that a key without the value does not stop the others.
         Try
-            key.DeleteValue(stuff)
+            userKey.DeleteValue(selectedName)
         Catch ex As Exception
 
         End Try
 
         Try
-            key2.DeleteValue(stuff)
+            machineKey.DeleteValue(selectedName)
         Catch ex As Exception
 
         End Try
         Try
-            key86.DeleteValue(stuff)
+            machine32Key.DeleteValue(selectedName)
         Catch ex As Exception
 
         End Try
         ' Rebuilt in the same key order as on load.
         ListBox1.Items.Clear()
         Try
-            key.GetValueNames()
-            For I As Integer = 0 To UBound(key.GetValueNames())
-                ListBox1.Items.Add(key.GetValueNames()(I))
+            userKey.GetValueNames()
+            For I As Integer = 0 To UBound(userKey.GetValueNames())
+                ListBox1.Items.Add(userKey.GetValueNames()(I))
             Next
-            key.Close()
+            userKey.Close()
         Catch ex As Exception
         End Try
 
         Try
-            key2.GetValueNames()
-            For I As Integer = 0 To UBound(key2.GetValueNames())
-                ListBox1.Items.Add(key2.GetValueNames()(I))
+            machineKey.GetValueNames()
+            For I As Integer = 0 To UBound(machineKey.GetValueNames())
+                ListBox1.Items.Add(machineKey.GetValueNames()(I))
             Next
-            key2.Close()
+            machineKey.Close()
         Catch ex As Exception
         End Try
 
         Try
-            key86.GetValueNames()
-            For I As Integer = 0 To UBound(key86.GetValueNames())
-                ListBox1.Items.Add(key86.GetValueNames()(I))
+            machine32Key.GetValueNames()
+            For I As Integer = 0 To UBound(machine32Key.GetValueNames())
+                ListBox1.Items.Add(machine32Key.GetValueNames()(I))
             Next
-            key86.Close()
+            machine32Key.Close()
         Catch ex As Exception
         End Try
     End Sub
@@ -138,7 +138,7 @@ Public Class StartupManager
     ''' The form is borderless, so dragging is handled here. Clicks on child controls do not reach
     ''' these handlers.
     ''' </summary>
-    Private Sub Startupmananger_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub StartupManager_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         drag = True
         ' Cursor offset from the form's corner. For example, cursor X 500 with Left 300 gives 200,
         ' and moving the cursor to 520 sets Left to 320.
@@ -147,7 +147,7 @@ Public Class StartupManager
 
     End Sub
 
-    Private Sub Startupmananger_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub StartupManager_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If drag Then
             Me.Left = Windows.Forms.Cursor.Position.X - mousex
             Me.Top = Windows.Forms.Cursor.Position.Y - mousey
@@ -155,7 +155,7 @@ Public Class StartupManager
 
     End Sub
 
-    Private Sub Startupmananger_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub StartupManager_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         drag = False
 
     End Sub

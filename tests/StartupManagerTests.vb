@@ -63,13 +63,13 @@ Public Class StartupManagerTests
         Try
             Dim manager = OpenManager()
             manager.ListBox1.SelectedIndex = -1
-            manager.KryptonButton1.PerformClick()
+            manager.RemoveStartupButton.PerformClick()
             keys = RunKeys()
             Assert.All(keys, Sub(k) Assert.Contains(name, k.GetValueNames()))
             Dim expected = AllNames(keys).Where(Function(n) n <> name).ToArray()
 
             manager.ListBox1.SelectedItem = name
-            manager.KryptonButton1.PerformClick()
+            manager.RemoveStartupButton.PerformClick()
             keys = RunKeys()
             Assert.All(keys, Sub(k) Assert.DoesNotContain(name, k.GetValueNames()))
             Assert.Contains(name & "Kept", keys(1).GetValueNames())
