@@ -73,7 +73,7 @@ Partial Class Form7
         Me.ViewResultsButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ViewResultsButton.Font = New System.Drawing.Font("Trebuchet MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ViewResultsButton.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.ViewResultsButton.Image = My.Resources.Resources.x40_53579edit
+        Me.ViewResultsButton.Image = My.Resources.Resources.edit
         Me.ViewResultsButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ViewResultsButton.Location = New System.Drawing.Point(38, 82)
         Me.ViewResultsButton.Name = "ViewResultsButton"

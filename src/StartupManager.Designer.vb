@@ -111,7 +111,7 @@ Partial Class StartupManager
         'Button9
         '
         Me.Button9.BackColor = System.Drawing.Color.Transparent
-        Me.Button9.BackgroundImage = My.Resources.Resources.__
+        Me.Button9.BackgroundImage = My.Resources.Resources.minimize
         Me.Button9.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.Button9.FlatAppearance.BorderColor = System.Drawing.Color.White
         Me.Button9.FlatAppearance.BorderSize = 0

@@ -38,9 +38,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property x40_53579edit() As System.Drawing.Bitmap
+        Friend ReadOnly Property edit() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("x40_53579edit"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("edit"), System.Drawing.Bitmap)
             End Get
         End Property
 
@@ -50,9 +50,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property __() As System.Drawing.Bitmap
+        Friend ReadOnly Property minimize() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("__"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("minimize"), System.Drawing.Bitmap)
             End Get
         End Property
     End Module
